@@ -35,6 +35,7 @@ Module Main
             ' The main screen is modal, and End after it closes ends the program.
             Dim frmStart As New frmStart
             frmStart.ShowDialog()
+            LoginOff()
             End
 
         Else

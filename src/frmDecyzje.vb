@@ -438,7 +438,7 @@ Public Class frmDecyzje
                 DodajPrzelew(r.fldDodatekIDKonto, r.fldKwotaDodatku)
             End If
             If r.fldDodatekRyczaltPrzelew = True And r.fldKwotaDodatkuRyczalt > 0 Then
-                DodajPrzelew(r.fldDodatekIDKonto, r.fldKwotaDodatkuRyczalt)
+                DodajPrzelew(r.fldDodatekRyczaltIDKonto, r.fldKwotaDodatkuRyczalt)
             End If
 
             If r.fldEnergetycznyPrzelew = True And r.fldKwotaEnergetyczny > 0 Then

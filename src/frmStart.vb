@@ -30,6 +30,7 @@ Public Class frmStart
     ''' run after it.
     ''' </summary>
     Private Sub btnZamknij_Click(sender As Object, e As EventArgs) Handles btnZamknij.Click
+        LoginOff()
         End
     End Sub
 

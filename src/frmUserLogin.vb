@@ -6,7 +6,7 @@ Public Class frmUserLogin
     Public strNazwisko As String
     Dim intAutoclose As Integer = 11
 
-    Private Sub frmUserLogin_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmUserLogin_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         If Not strLogin = "" Then
             txtPassword.Focus()
         Else
