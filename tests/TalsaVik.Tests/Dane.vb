@@ -51,3 +51,19 @@ Friend Module Dane
         End Using
     End Sub
 End Module
+
+''' <summary>
+''' Points the program at the test database, as Main does with the configured connection string.
+''' </summary>
+Public Class BazaTestowa
+    Public Sub New()
+        Dim strPolaczenie As String = "Data Source=127.0.0.1,1433;Initial Catalog=dbTalsavik2_test;User ID=talsavik;Password=talsavik"
+        TalsaVik.My.MySettings.Default("TalsaVikConnectionString") = strPolaczenie
+        TalsaVik.My.MySettings.Default("Talsavik2ConnectionString") = strPolaczenie
+    End Sub
+End Class
+
+<CollectionDefinition("Baza")>
+Public Class BazaKolekcja
+    Implements ICollectionFixture(Of BazaTestowa)
+End Class
