@@ -17,7 +17,11 @@ pg_ctlcluster "$ver" "$cluster" status >/dev/null 2>&1 || pg_ctlcluster "$ver" "
 dotnet build -v q -nologo -c Release stubs/SqlServerStandIn >/dev/null
 standin=stubs/SqlServerStandIn/bin/Release/net10.0/SqlServerStandIn.dll
 
-[ "${2:-}" = --fresh ] && psql_su "DROP DATABASE IF EXISTS \"$db\" WITH (FORCE)"
+if [ "${2:-}" = --fresh ]; then
+    # The stand-in's connections to the old database die with it: start the stand-in anew.
+    pkill -f SqlServerStandIn.dll && while pgrep -f SqlServerStandIn.dll >/dev/null; do sleep 0.1; done
+    psql_su "DROP DATABASE IF EXISTS \"$db\" WITH (FORCE)"
+fi
 if [ -z "$(psql_su "SELECT 1 FROM pg_database WHERE datname = '$db'")" ]; then
     psql_su "CREATE DATABASE \"$db\" OWNER talsavik"
     dotnet "$standin" --script src/dbTalsavik2.sql "$db" talsavik talsavik

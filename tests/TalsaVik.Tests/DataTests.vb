@@ -19,11 +19,14 @@ Public Class DataTests
     <Fact>
     Public Sub LogowanieIWylogowanieZostajaWTabLog()
         CurrentLogUser.ID = 1
-        Dim datPrzed As Date = Date.Now.AddSeconds(-1)
+        Dim intPrzed As Integer
+        Using db As New TalsaVikClasses1DataContext
+            intPrzed = If(db.tabLogs.Max(Function(r) CType(r.ID, Integer?)), 0)
+        End Using
         Login()
         LoginOff()
         Using db As New TalsaVikClasses1DataContext
-            Dim opisy = (From r In db.tabLogs Where r.IDUser = 1 And r.fldData >= datPrzed Select r.fldIDOpis).ToList()
+            Dim opisy = (From r In db.tabLogs Where r.IDUser = 1 And r.ID > intPrzed Select r.fldIDOpis).ToList()
             Assert.Contains(CInt(enumOpisyLog.login), opisy)
             Assert.Contains(CInt(enumOpisyLog.loginOff), opisy)
         End Using
