@@ -4,7 +4,7 @@ Public Class frmDecyzje
 
     Private Sub frmDecyzje_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On open, the list and totals show decisions for today.
-        Me.dtpData.Value = Date.Now
+        Me.dtpData.Value = Date.Today
         Me.ViewDodatkiListaTableAdapter.Fill(Me.TalsaVikDataSet.ViewDodatkiLista, Me.dtpData.Value)
         WpiszSumy()
     End Sub
