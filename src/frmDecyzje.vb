@@ -514,7 +514,7 @@ Public Class frmDecyzje
             .strOtrzymuja1 = "1) Pan(i) " & GetImieNazwisko(r.fldIDWnioskodawca)
             ' When the decision has a transfer account, its owner becomes recipient 2 and "a/a"
             ' moves to 3. Otherwise "a/a" is numbered 2.
-            If r.fldDodatekIDKonto <> 0 Then
+            If r.fldDodatekIDKonto > 0 Then
                 .strOtrzymuja2 = "2) " & GetKontoWlasciciel(r.fldDodatekIDKonto)
                 .strOtrzymuja3 = "3) a/a"
             Else
