@@ -369,7 +369,7 @@ Public Class frmDecyzjeAdd
 
     Private Sub btnAnuluj_Click(sender As Object, e As EventArgs) Handles btnAnuluj.Click
         booOK = False
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub btnPrzelewDodatek_Click(sender As Object, e As EventArgs) Handles btnPrzelewDodatek.Click
         Dim OutForm As New frmOdbiorcyPrzelewow
@@ -487,7 +487,7 @@ L0:
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         booOK = True
-        Me.Hide()
+        Me.Close()
     End Sub
 
 

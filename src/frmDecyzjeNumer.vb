@@ -9,8 +9,8 @@ Public Class frmDecyzjeNumer
     Private Sub btnAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnuluj.Click
 
         booOK = False
-        ' Hide keeps the form alive, so the caller can read booOK afterwards.
-        Me.Hide()
+        ' Closing a dialog does not dispose it, so the caller can read booOK afterwards.
+        Me.Close()
 
     End Sub
 
@@ -21,7 +21,7 @@ Public Class frmDecyzjeNumer
         ' even, so "2.5" gives 2.
         intNumer = CInt(CDec(txtNumer.Text))
         strNumer = labPrzyklad.Text
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

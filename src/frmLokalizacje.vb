@@ -28,9 +28,9 @@ Public Class frmLokalizacje
 
     Private Sub btnAnuluj_Click(sender As System.Object, e As System.EventArgs) Handles btnAnuluj.Click
         booOK = False
-        ' The form is hidden rather than closed, so the caller can still read booOK and
+        ' Closing a dialog does not dispose it, so the caller can still read booOK and
         ' intIDLokalizacja.
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub btnWybierz_Click(sender As System.Object, e As System.EventArgs) Handles btnWybierz.Click
         Me.Validate()
@@ -40,7 +40,7 @@ Public Class frmLokalizacje
         ' Column 0 is the hidden ID column. This relies on a selected row, which SelectionChanged
         ' guarantees by enabling the button.
         intIDLokalizacja = CType(TabLokalizacjeDataGridView.SelectedRows(0).Cells(0).Value, Integer)   '0 - kolumna z ID
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub TabLokalizacjeDataGridView_SelectionChanged(sender As System.Object, e As System.EventArgs) Handles TabLokalizacjeDataGridView.SelectionChanged
         If TabLokalizacjeDataGridView.SelectedRows.Count >= 1 Then

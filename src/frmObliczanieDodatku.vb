@@ -447,9 +447,9 @@ L0:
     Private Sub btnAnuluj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnuluj.Click
 
         booOK = False
-        ' The form is hidden rather than closed, so the caller can still read booOK and the public
+        ' Closing a dialog does not dispose it, so the caller can still read booOK and the public
         ' fields.
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
@@ -464,7 +464,7 @@ L0:
         Else
             ZapisanieExtend()
         End If
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

@@ -23,8 +23,8 @@ Public Class frmOdbiorcyPrzelewow
 
     Private Sub btnAnuluj_Click(sender As System.Object, e As System.EventArgs) Handles btnAnuluj.Click
         booOK = False
-        ' Hidden rather than closed, so the caller can still read booOK and intIDPrzelew.
-        Me.Hide()
+        ' Closing a dialog does not dispose it, so the caller can still read booOK and intIDPrzelew.
+        Me.Close()
     End Sub
 
 
@@ -56,7 +56,7 @@ Public Class frmOdbiorcyPrzelewow
         intIDPrzelew = TabOdbiorcyPrzelewowDataGridView.SelectedRows(0).Cells(0).Value
         booOK = True
 
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

@@ -23,16 +23,16 @@ Public Class frmUserAddNew
 
     Private Sub btnAnuluj_Click(sender As Object, e As EventArgs) Handles btnAnuluj.Click
         booOK = False
-        ' Hide, not Close, keeps the form undisposed so the caller can still read booOK and the
+        ' Closing a dialog does not dispose it, so the caller can still read booOK and the
         ' string fields after the dialog returns.
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         strLogin = txtLogin.Text
         strImie = txtImie.Text
         strNazwisko = txtNazwisko.Text
         booOK = True
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub TestOK()
         ' A field holding only spaces counts as filled.

@@ -12,6 +12,6 @@ Public Class frmUserPassword
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         strStareHaslo = txtStareHaslo.Text
         strHaslo = txtHaslo.Text
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -37,10 +37,10 @@ Public Class frmWnioskodawcy
         Me.TableAdapterManager1.UpdateAll(Me.TalsaVikDataSet1)
         ' -1 marks a confirmed choice, 0 a cancel.
         booOK = -1
-        ' Cells(0) is the hidden ID column; Hide instead of Close leaves this form, with booOK and
+        ' Cells(0) is the hidden ID column; closing the dialog leaves this form, with booOK and
         ' intIDWnioskodawca, for the caller to read.
         intIDWnioskodawca = TabWnioskodawcyDataGridView1.SelectedRows.Item(0).Cells(0).Value
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub TabWnioskodawcyBindingSource1BindingNavigatorSaveItem_Click_1(sender As System.Object, e As System.EventArgs) Handles TabWnioskodawcyBindingSource1BindingNavigatorSaveItem.Click
