@@ -195,6 +195,7 @@ Partial Class frmLokalizacje
         '
         'TabLokalizacjeDataGridView
         '
+        Me.TabLokalizacjeDataGridView.AllowUserToAddRows = False
         Me.TabLokalizacjeDataGridView.AutoGenerateColumns = False
         Me.TabLokalizacjeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabLokalizacjeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})

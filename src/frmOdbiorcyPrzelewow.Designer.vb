@@ -196,6 +196,7 @@ Partial Class frmOdbiorcyPrzelewow
         '
         'TabOdbiorcyPrzelewowDataGridView
         '
+        Me.TabOdbiorcyPrzelewowDataGridView.AllowUserToAddRows = False
         Me.TabOdbiorcyPrzelewowDataGridView.AutoGenerateColumns = False
         Me.TabOdbiorcyPrzelewowDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabOdbiorcyPrzelewowDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})

@@ -194,6 +194,7 @@ Partial Class frmStawkiEnergetyczny
         '
         'TabStawkiEnergetycznyDataGridView
         '
+        Me.TabStawkiEnergetycznyDataGridView.AllowUserToAddRows = False
         Me.TabStawkiEnergetycznyDataGridView.AutoGenerateColumns = False
         Me.TabStawkiEnergetycznyDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabStawkiEnergetycznyDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})

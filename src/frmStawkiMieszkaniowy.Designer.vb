@@ -199,6 +199,7 @@ Partial Class frmStawkiMieszkaniowy
         '
         'TabStawkiMieszkaniowyDataGridView
         '
+        Me.TabStawkiMieszkaniowyDataGridView.AllowUserToAddRows = False
         Me.TabStawkiMieszkaniowyDataGridView.AutoGenerateColumns = False
         Me.TabStawkiMieszkaniowyDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabStawkiMieszkaniowyDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.fldStawkaPodw})

@@ -194,6 +194,7 @@ Partial Class frmStawkiNajnEmeryt
         '
         'TabNajnEmeryturaDataGridView
         '
+        Me.TabNajnEmeryturaDataGridView.AllowUserToAddRows = False
         Me.TabNajnEmeryturaDataGridView.AutoGenerateColumns = False
         Me.TabNajnEmeryturaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabNajnEmeryturaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

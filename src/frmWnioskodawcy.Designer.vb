@@ -217,6 +217,7 @@ Partial Class frmWnioskodawcy
         '
         'TabWnioskodawcyDataGridView1
         '
+        Me.TabWnioskodawcyDataGridView1.AllowUserToAddRows = False
         Me.TabWnioskodawcyDataGridView1.AutoGenerateColumns = False
         Me.TabWnioskodawcyDataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TabWnioskodawcyDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})
