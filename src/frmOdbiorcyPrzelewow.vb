@@ -30,6 +30,9 @@ Public Class frmOdbiorcyPrzelewow
 
     Private Sub ZaznaczWybraneKonto()
 
+        ' With no recipients yet there is no row to select (nor a placeholder new row).
+        If TabOdbiorcyPrzelewowDataGridView.RowCount = 0 Then Exit Sub
+
         ' Clears the grid's default first-row selection so only the row matching intIDPrzelew
         ' stays highlighted.
         TabOdbiorcyPrzelewowDataGridView.Rows(0).Selected = False
