@@ -183,50 +183,6 @@ Partial Public Class TalsaVikDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property tabLokalizacjeRow() As tabLokalizacjeRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_tabDodatki_tabLokalizacje")),tabLokalizacjeRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_tabDodatki_tabLokalizacje"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property tabOdbiorcyPrzelewowRowByFK_tabDodatki_tabOdbiorcyPrzelewow() As tabOdbiorcyPrzelewowRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_tabDodatki_tabOdbiorcyPrzelewow")),tabOdbiorcyPrzelewowRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_tabDodatki_tabOdbiorcyPrzelewow"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property tabOdbiorcyPrzelewowRowByFK_tabDodatki_tabOdbiorcyPrzelewow1() As tabOdbiorcyPrzelewowRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_tabDodatki_tabOdbiorcyPrzelewow1")),tabOdbiorcyPrzelewowRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_tabDodatki_tabOdbiorcyPrzelewow1"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property tabWnioskodawcyRow() As tabWnioskodawcyRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_tabDodatki_tabWnioskodawcy")),tabWnioskodawcyRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_tabDodatki_tabWnioskodawcy"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsfldDodatekIDKontoNull() As Boolean
             Return Me.IsNull(Me.tabletabDodatki.fldDodatekIDKontoColumn)
         End Function
@@ -1523,42 +1479,6 @@ Partial Public Class TalsaVikDataSet
                 Me(Me.tabletabDecyzjeWnioskodawcy.fldKwotaEnergetycznyColumn) = value
             End Set
         End Property
-    End Class
-    
-    Partial Public Class tabOdbiorcyPrzelewowRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsfldAdres2Null() As Boolean
-            Return Me.IsNull(Me.tabletabOdbiorcyPrzelewow.fldAdres2Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetfldAdres2Null()
-            Me(Me.tabletabOdbiorcyPrzelewow.fldAdres2Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GettabDodatkiRowsByFK_tabDodatki_tabOdbiorcyPrzelewow() As tabDodatkiRow()
-            If (Me.Table.ChildRelations("FK_tabDodatki_tabOdbiorcyPrzelewow") Is Nothing) Then
-                Return New tabDodatkiRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tabDodatki_tabOdbiorcyPrzelewow")),tabDodatkiRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GettabDodatkiRowsByFK_tabDodatki_tabOdbiorcyPrzelewow1() As tabDodatkiRow()
-            If (Me.Table.ChildRelations("FK_tabDodatki_tabOdbiorcyPrzelewow1") Is Nothing) Then
-                Return New tabDodatkiRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tabDodatki_tabOdbiorcyPrzelewow1")),tabDodatkiRow())
-            End If
-        End Function
     End Class
     
 End Class
