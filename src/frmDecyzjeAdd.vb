@@ -121,12 +121,12 @@ Public Class frmDecyzjeAdd
             If rowLokalizacje.First.fldUlica <> "" Then
                 Dim strWynik As String
                 strWynik = rowLokalizacje.First.fldMiejscowosc & ", " & rowLokalizacje.First.fldUlica & " " & rowLokalizacje.First.fldNrDom
-                If rowLokalizacje.First.fldNrMieszk <> 1 Or rowLokalizacje.First.fldNrMieszk <> "" Then strWynik = strWynik & "/" & rowLokalizacje.First.fldNrMieszk
+                If rowLokalizacje.First.fldNrMieszk <> "" Then strWynik = strWynik & "/" & rowLokalizacje.First.fldNrMieszk
                 Return strWynik
             Else
                 Dim strWynik As String
                 strWynik = rowLokalizacje.First.fldMiejscowosc & " " & rowLokalizacje.First.fldNrDom
-                If rowLokalizacje.First.fldNrMieszk <> 1 Or rowLokalizacje.First.fldNrMieszk <> "" Then strWynik = strWynik & "/" & rowLokalizacje.First.fldNrMieszk
+                If rowLokalizacje.First.fldNrMieszk <> "" Then strWynik = strWynik & "/" & rowLokalizacje.First.fldNrMieszk
                 Return strWynik
             End If
         Else

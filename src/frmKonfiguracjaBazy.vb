@@ -17,6 +17,10 @@ Public Class frmKonfiguracjaBazy
         My.Settings.Item("TalsaVikConnectionString") = Me.txtDatabase.Text
         My.Settings.Item("Talsavik2ConnectionString") = Me.txtDatabase.Text
         My.Settings.ConnectionString = Me.txtDatabase.Text
+        ' Under Mono a setting still at its default is saved empty: give each its own value first.
+        For Each prop As System.Configuration.SettingsProperty In My.Settings.Properties
+            My.Settings.Item(prop.Name) = My.Settings.Item(prop.Name)
+        Next
         ' Without Save, edits last only until the application exits.
         My.Settings.Save()
         Me.Close()
