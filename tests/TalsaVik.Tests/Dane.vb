@@ -4,6 +4,29 @@ Imports System.Reflection
 ''' Puts test rows in through the program's own LINQ classes and frmDecyzje's own methods.
 ''' </summary>
 Friend Module Dane
+    ''' <summary>
+    ''' Runs krok and answers each window it opens as a user would: odpowiedz fills it in, then its
+    ''' default button (Enter) is pressed. Returns the titles of the windows answered.
+    ''' </summary>
+    Function Odpowiadaj(krok As Action, Optional odpowiedz As Action(Of Form) = Nothing) As List(Of String)
+        Dim tytuly As New List(Of String)
+        Dim otwarte As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        Using zegar As New Timer With {.Interval = 50}
+            AddHandler zegar.Tick,
+                Sub()
+                    For Each okno In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Except(otwarte).ToList()
+                        otwarte.Add(okno)
+                        tytuly.Add(okno.Text)
+                        If odpowiedz IsNot Nothing Then odpowiedz(okno)
+                        If okno.Visible AndAlso okno.AcceptButton IsNot Nothing Then okno.AcceptButton.PerformClick()
+                    Next
+                End Sub
+            zegar.Start()
+            krok()
+        End Using
+        Return tytuly
+    End Function
+
     Function Wywolaj(obiekt As Object, strMetoda As String, ParamArray args() As Object) As Object
         Return obiekt.GetType().GetMethod(strMetoda, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(obiekt, args)
     End Function

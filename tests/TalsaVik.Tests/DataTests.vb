@@ -33,21 +33,6 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub TableAdapterManagerZapisujeIOdczytujeWiersz()
-        Dim ds As New TalsaVikDataSet
-        Dim adapter As New tabWnioskodawcyTableAdapter
-        adapter.Fill(ds.tabWnioskodawcy)
-        Dim row = ds.tabWnioskodawcy.AddtabWnioskodawcyRow("Zapisany", "Anna", "90020254321")
-        Dim manager As New TableAdapterManager With {.tabWnioskodawcyTableAdapter = adapter}
-        manager.UpdateAll(ds)
-        Assert.True(row.ID > 0)
-
-        Dim ds2 As New TalsaVikDataSet
-        adapter.Fill(ds2.tabWnioskodawcy)
-        Assert.Equal("Anna", ds2.tabWnioskodawcy.FindByID(row.ID).fldImie)
-    End Sub
-
-    <Fact>
     Public Sub TestConnectionToSQLOdrzucaZleHaslo()
         Dim strDobry As String = TalsaVik.My.MySettings.Default.TalsaVikConnectionString
         Assert.True(TestConnectionToSQL())

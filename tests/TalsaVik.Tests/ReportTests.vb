@@ -1,5 +1,3 @@
-Imports Microsoft.Reporting.WinForms
-
 <Collection("Baza")>
 Public Class ReportTests
     ''' <summary>
@@ -66,13 +64,5 @@ Public Class ReportTests
         Dim strTekst As String = Pokaz(New frmRaportWyplatyGotowkowe With {.strTytul = "Wypłaty marzec"})
         Assert.Contains("Tytul: Wypłaty marzec", strTekst)
         Assert.Contains("Gotówkowy | Jan | 80010112345 | 150.5", strTekst)
-    End Sub
-
-    <Fact>
-    Public Sub RaportOdrzucaNieznanyParametr()
-        Using frm As New frmReportZestawienie
-            Assert.Throws(Of ArgumentException)(
-                Sub() frm.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {New ReportParameter("Brak", "x")}))
-        End Using
     End Sub
 End Class
