@@ -99,6 +99,7 @@ Public Class DecisionTests
         End Using
         Dim strPlik As String = IO.Path.Combine(IO.Path.GetTempPath(), "elixir-test.txt")
         IO.File.Delete(strPlik)
+        ' The save dialog offers the window's title as the file name; Enter accepts it.
         Using frm As New frmPrzelewy With {.datData = #2/1/2069#, .Text = strPlik}
             frm.Show()
             Odpowiadaj(Sub() frm.btnExport.PerformClick())
