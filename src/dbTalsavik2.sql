@@ -233,58 +233,10 @@ FROM [dbo].[tabUserUprawnienia] AS UU
 GO
 
 -- Decisions with applicant and dwelling. The adapters filter it by date
--- (fldDataStart <= @Data AND fldDataStop >= @Data), by energy amount and by ID.
+-- (fldDataStart <= @Data AND fldDataStop >= @Data), by energy amount and by ID;
+-- the DataSet's ViewDodatkiEnergetyczny and ViewDodatkiDecyzja tables are
+-- filled from it.
 CREATE VIEW [dbo].[ViewDodatkiLista] AS
-SELECT
-    D.[ID] AS [ID],
-    W.[fldNazwisko] AS [fldNazwisko],
-    W.[fldImie] AS [fldImie],
-    W.[fldPesel] AS [fldPesel],
-    L.[fldMiejscowosc] AS [fldMiejscowosc],
-    L.[fldUlica] AS [fldUlica],
-    L.[fldNrDom] AS [fldNrDom],
-    L.[fldNrMieszk] AS [fldNrMieszk],
-    D.[fldNrDecyzji] AS [fldNrDecyzji],
-    D.[fldDataStart] AS [fldDataStart],
-    D.[fldDataStop] AS [fldDataStop],
-    D.[fldKwotaDodatku] AS [fldKwotaDodatku],
-    D.[fldKwotaEnergetyczny] AS [fldKwotaEnergetyczny],
-    D.[fldIloscOsob] AS [fldIloscOsob],
-    D.[fldNumerMieszkaniowy] AS [fldNumerMieszkaniowy],
-    D.[fldKwotaDodatkuRyczalt] AS [fldKwotaDodatkuRyczalt],
-    D.[fldNumerEnergetyczny] AS [fldNumerEnergetyczny],
-    D.[fldNrDecyzjiEnergetyczny] AS [fldNrDecyzjiEnergetyczny]
-FROM [dbo].[tabDodatki] AS D
-    INNER JOIN [dbo].[tabWnioskodawcy] AS W ON W.[ID] = D.[fldIDWnioskodawca]
-    INNER JOIN [dbo].[tabLokalizacje] AS L ON L.[ID] = D.[fldIDLokalizacja];
-GO
-
--- Decisions that carry an energy allowance.
-CREATE VIEW [dbo].[ViewDodatkiEnergetyczny] AS
-SELECT
-    D.[ID] AS [ID],
-    W.[fldNazwisko] AS [fldNazwisko],
-    W.[fldImie] AS [fldImie],
-    W.[fldPesel] AS [fldPesel],
-    L.[fldMiejscowosc] AS [fldMiejscowosc],
-    L.[fldUlica] AS [fldUlica],
-    L.[fldNrDom] AS [fldNrDom],
-    L.[fldNrMieszk] AS [fldNrMieszk],
-    D.[fldNrDecyzji] AS [fldNrDecyzji],
-    D.[fldDataStart] AS [fldDataStart],
-    D.[fldDataStop] AS [fldDataStop],
-    D.[fldKwotaEnergetyczny] AS [fldKwotaEnergetyczny],
-    D.[fldIloscOsob] AS [fldIloscOsob],
-    D.[fldNumerEnergetyczny] AS [fldNumerEnergetyczny],
-    D.[fldNrDecyzjiEnergetyczny] AS [fldNrDecyzjiEnergetyczny]
-FROM [dbo].[tabDodatki] AS D
-    INNER JOIN [dbo].[tabWnioskodawcy] AS W ON W.[ID] = D.[fldIDWnioskodawca]
-    INNER JOIN [dbo].[tabLokalizacje] AS L ON L.[ID] = D.[fldIDLokalizacja]
-WHERE D.[fldKwotaEnergetyczny] > 0;
-GO
-
--- One decision with everything its printed decision shows (filtered by ID).
-CREATE VIEW [dbo].[ViewDodatkiDecyzja] AS
 SELECT
     D.[ID] AS [ID],
     W.[fldNazwisko] AS [fldNazwisko],
