@@ -170,6 +170,14 @@ Public Class TdsReader
         Return ms.ToArray()
     End Function
 
+    ''' <summary>Reads a value with a USHORTLEN length, or a PLP one when the declared maximum
+    ''' is 0xFFFF (the max types); Nothing for NULL.</summary>
+    Private Function VarBytes(maxLen As Integer) As Byte()
+        If maxLen = &HFFFF Then Return Plp()
+        Dim len = U16()
+        Return If(len = &HFFFF, Nothing, Bytes(len))
+    End Function
+
     ''' <summary>Reads TYPE_INFO and then the value of one RPC parameter.
     ''' Returns the value (DBNull.Value for NULL) and the PostgreSQL type to bind it with.</summary>
     Public Function TypedValue(ByRef pgType As NpgsqlDbType) As Object
@@ -252,13 +260,7 @@ Public Class TdsReader
                 Dim maxLen = U16()
                 Dim coll = Bytes(5)
                 pgType = NpgsqlDbType.Text
-                Dim raw As Byte()
-                If maxLen = &HFFFF Then
-                    raw = Plp()
-                Else
-                    Dim len = U16()
-                    raw = If(len = &HFFFF, Nothing, Bytes(len))
-                End If
+                Dim raw = VarBytes(maxLen)
                 If raw Is Nothing Then Return DBNull.Value
                 If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(raw)
                 Return CollationEncoding(coll).GetString(raw)
@@ -272,13 +274,7 @@ Public Class TdsReader
             Case &HA5, &HAD ' BIGVARBINARY, BIGBINARY
                 Dim maxLen = U16()
                 pgType = NpgsqlDbType.Bytea
-                Dim raw As Byte()
-                If maxLen = &HFFFF Then
-                    raw = Plp()
-                Else
-                    Dim len = U16()
-                    raw = If(len = &HFFFF, Nothing, Bytes(len))
-                End If
+                Dim raw = VarBytes(maxLen)
                 Return If(raw Is Nothing, CType(DBNull.Value, Object), raw)
             Case &H22 ' IMAGE
                 I32() : pgType = NpgsqlDbType.Bytea
