@@ -154,9 +154,9 @@ Module Main
             ElseIf t < 5 Then
                 s = s & Slowo(t) & "miliony "
             Else
-                ' From 5 millions up, a last digit of 2 to 4 takes "miliony", e.g. 22; others take
-                ' "milionów", e.g. 25.
-                If (t - Int(t / 10) * 10) >= 2 And (t - Int(t / 10) * 10) <= 4 Then
+                ' From 5 millions up, a last digit of 2 to 4 outside 12 to 14 takes "miliony", e.g. 22;
+                ' others take "milionów", e.g. 25 or 112.
+                If (t - Int(t / 10) * 10) >= 2 And (t - Int(t / 10) * 10) <= 4 And Not ((t - Int(t / 100) * 100) >= 12 And (t - Int(t / 100) * 100) <= 14) Then
                     s = s & Slowo(t) & "miliony "
                 Else
                     s = s & Slowo(t) & "milionów "
@@ -172,7 +172,11 @@ Module Main
             ElseIf i < 5 Then
                 s = s & Slowo(i) & "tysiące "
             Else
-                s = s & Slowo(i) & "tysięcy "
+                If (i - Int(i / 10) * 10) >= 2 And (i - Int(i / 10) * 10) <= 4 And Not ((i - Int(i / 100) * 100) >= 12 And (i - Int(i / 100) * 100) <= 14) Then
+                    s = s & Slowo(i) & "tysiące "
+                Else
+                    s = s & Slowo(i) & "tysięcy "
+                End If
             End If
             wartosc = wartosc - (i * 1000)
         End If
