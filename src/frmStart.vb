@@ -1,7 +1,8 @@
 Public Class frmStart
     Private Sub btnUzytkownicy_Click(sender As Object, e As EventArgs) Handles btnUzytkownicy.Click
-        Dim frm As New frmUserAdmin
-        frm.ShowDialog()
+        Using frm As New frmUserAdmin
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub frmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -11,18 +12,21 @@ Public Class frmStart
     End Sub
 
     Private Sub btnDecyzje_Click(sender As Object, e As EventArgs) Handles btnDecyzje.Click
-        Dim frm As New frmDecyzje
-        frm.ShowDialog()
+        Using frm As New frmDecyzje
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnWnioskodawcy_Click(sender As Object, e As EventArgs) Handles btnWnioskodawcy.Click
-        Dim frm As New frmWnioskodawcy
-        frm.ShowDialog()
+        Using frm As New frmWnioskodawcy
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnLokalizacje_Click(sender As Object, e As EventArgs) Handles btnLokalizacje.Click
-        Dim frm As New frmLokalizacje
-        frm.ShowDialog()
+        Using frm As New frmLokalizacje
+            frm.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
@@ -35,8 +39,9 @@ Public Class frmStart
     End Sub
 
     Private Sub btnKonfiguracja_Click(sender As Object, e As EventArgs) Handles btnKonfiguracja.Click
-        Dim frm As New frmKonfiguracja
-        frm.ShowDialog()
+        Using frm As New frmKonfiguracja
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
