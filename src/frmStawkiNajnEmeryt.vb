@@ -15,7 +15,10 @@ Public Class frmStawkiNajnEmeryt
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Closing does not save, so unsaved edits are dropped.
+        ' Pending edits are saved before closing.
+        Me.Validate()
+        Me.TabNajnEmeryturaBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.TalsaVikDataSet)
         Close()
     End Sub
 
