@@ -60,8 +60,9 @@ Public Class frmUserAdmin
                 Else
                     .booNoweHaslo = False
                 End If
-                .ShowDialog()
+                Dim wynikDialogu As System.Windows.Forms.DialogResult = .ShowDialog()
                 Me.Select()
+                If wynikDialogu <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 Dim strStaraID As String = Convert.ToString(User.ID) & .strStareHaslo & User.fldLogin
 
                 If xHaslo = 0 Or xHaslo = strStaraID.GetHashCode Then

@@ -31,6 +31,7 @@ Partial Class frmUserPassword
         '
         'btnOK
         '
+        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.Location = New System.Drawing.Point(178, 88)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(142, 29)
