@@ -66,6 +66,7 @@ Public Class frmWnioskodawcy
     End Sub
 
     Private Sub btnDecyzje_Click(sender As System.Object, e As System.EventArgs) Handles btnDecyzje.Click
+        If TabWnioskodawcyDataGridView1.SelectedRows.Count = 0 Then Exit Sub
         With New frmDecyzjeWnioskodawcy
             .intIDWnioskodawca = TabWnioskodawcyDataGridView1.SelectedRows.Item(0).Cells(0).Value
             ' Cells(2) is first name and Cells(1) surname, giving "first name surname"; these
