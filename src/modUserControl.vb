@@ -50,6 +50,7 @@ Module modUserControl
 
         Dim v = (From rowUprawnienia In db.ViewUserUprawnienias Where rowUprawnienia.fldIDUser = CurrentLogUser.ID _
                 And rowUprawnienia.fldSymbol = strUprawnienie Select rowUprawnienia.fldIDUser).Any
+        db.Dispose()
         If v Then
             Return True
         Else
@@ -66,6 +67,7 @@ Module modUserControl
 
         Dim v = (From rowUprawnienia In db.ViewUserUprawnienias Where rowUprawnienia.fldIDUser = CurrentLogUser.ID _
                 And rowUprawnienia.fldSymbol = strUprawnienie Select rowUprawnienia.fldIDUser).Any
+        db.Dispose()
         If v Then
             Return True
         Else
