@@ -38,6 +38,9 @@ Public Class FormTests
 
             Dim wiersz = frm.TabUserDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(w) w.Cells(0).Value = user.ID)
             frm.TabUserDataGridView.CurrentCell = wiersz.Cells(0)
+            ' Closing the password window without OK leaves the user without a password.
+            Assert.Empty(Odpowiadaj(Sub() frm.btnHaslo.PerformClick(), Sub(okno) okno.Close()).Skip(1))
+            Assert.Equal(0, New tabUserTableAdapter().GetData().FindByID(user.ID).fldPassword)
             Dim tytuly = Odpowiadaj(Sub() frm.btnHaslo.PerformClick(),
                                     Sub(okno)
                                         If TypeOf okno Is frmUserPassword Then CType(okno, frmUserPassword).txtHaslo.Text = "tajne"
@@ -49,9 +52,9 @@ Public Class FormTests
     End Sub
 
     ''' <summary>
-    ''' Adds a row as the navigator's Add does, fills it and presses the navigator's Save.
+    ''' Adds a row as the navigator's Add does, fills it and presses the given Save or OK button.
     ''' </summary>
-    Private Shared Sub ZapiszNowyWiersz(frm As Form, zrodlo As BindingSource, zapisz As ToolStripButton,
+    Private Shared Sub ZapiszNowyWiersz(frm As Form, zrodlo As BindingSource, zapisz As Object,
                                         ParamArray pola() As Object)
         frm.Show()
         Dim wiersz = CType(zrodlo.AddNew(), DataRowView)
@@ -67,6 +70,10 @@ Public Class FormTests
     <Fact>
     Public Sub ListyZapisujaNowyWierszPrzyciskiemZapisz()
         Dim frmW As New frmWnioskodawcy
+        ' With no row picked, Decyzje opens nothing.
+        frmW.Show()
+        frmW.TabWnioskodawcyDataGridView1.ClearSelection()
+        frmW.btnDecyzje.PerformClick()
         ZapiszNowyWiersz(frmW, frmW.TabWnioskodawcyBindingSource1, frmW.TabWnioskodawcyBindingSource1BindingNavigatorSaveItem,
                          "fldNazwisko", "Listowy", "fldImie", "Adam", "fldPesel", "70010154321")
         Dim frmL As New frmLokalizacje
@@ -98,6 +105,12 @@ Public Class FormTests
                          "ID", 71, "fldIlOsobOd", 7, "fldIlOsobDo", 9, "fldStawka", 33.5D)
         Using db As New TalsaVikClasses1DataContext
             Assert.Equal(33.5D, db.tabStawkiEnergetycznies.Single(Function(r) r.ID = 71).fldStawka)
+        End Using
+        ' The lowest pension editor saves on OK.
+        Dim frmN As New frmStawkiNajnEmeryt
+        ZapiszNowyWiersz(frmN, frmN.TabNajnEmeryturaBindingSource, frmN.btnOK, "fldDataOd", #1/1/2070#, "fldKwota", 1700D)
+        Using db As New TalsaVikClasses1DataContext
+            Assert.Equal(1700D, db.tabNajnEmeryturas.Single(Function(r) r.fldDataOd = #1/1/2070#).fldKwota)
         End Using
     End Sub
 

@@ -5,6 +5,8 @@ Public Class MainFunctionsTests
         Assert.Equal("dwa miliony trzysta tysięcy piętnaście zł", naSlowo(2300015D, "zł"))
         Assert.Equal("dwadzieścia dwa miliony zł", naSlowo(22000000D, "zł"))
         Assert.Equal("dwadzieścia pięć milionów zł", naSlowo(25000000D, "zł"))
+        Assert.Equal("dwanaście milionów zł", naSlowo(12000000D, "zł"))
+        Assert.Equal("dwadzieścia dwa tysiące zł", naSlowo(22000D, "zł"))
     End Sub
 
     <Fact>
