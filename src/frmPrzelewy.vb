@@ -38,8 +38,7 @@ Public Class frmPrzelewy
                 For Each record In records
                     ' Elixir amounts are in grosze, so 123.45 becomes 12345. Convert.ToInt32
                     ' rounds halves to even and throws above Int32.MaxValue.
-                    Dim sumaPrzelewow = CDec(100) * record.fldSumaPrzelewow
-                    suma = Convert.ToInt32(sumaPrzelewow)
+                    suma = Convert.ToInt32(100 * record.fldSumaPrzelewow)
 
                     ' Mid takes characters 3 to 10, which is the bank number in a 26-digit account
                     ' number.
