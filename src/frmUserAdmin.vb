@@ -13,13 +13,13 @@ Public Class frmUserAdmin
                 Me.Select()
                 If .booOK Then
                     Dim TabelaDanych As DataTable = TalsaVikDataSet.Tables("tabUser")
-                    Dim rwszacT As DataRow = TabelaDanych.NewRow
-                    rwszacT.Item("fldLogin") = .strLogin
-                    rwszacT.Item("fldPassword") = 0
-                    rwszacT.Item("fldImie") = .strImie
-                    rwszacT.Item("fldNazwisko") = .strNazwisko
-                    rwszacT.Item("fldDataHasla") = Now
-                    TabelaDanych.Rows.Add(rwszacT)
+                    Dim wierszUzytkownika As DataRow = TabelaDanych.NewRow
+                    wierszUzytkownika.Item("fldLogin") = .strLogin
+                    wierszUzytkownika.Item("fldPassword") = 0
+                    wierszUzytkownika.Item("fldImie") = .strImie
+                    wierszUzytkownika.Item("fldNazwisko") = .strNazwisko
+                    wierszUzytkownika.Item("fldDataHasla") = Now
+                    TabelaDanych.Rows.Add(wierszUzytkownika)
 
                     Me.TableAdapterManager.UpdateAll(Me.TalsaVikDataSet)
                 End If
