@@ -154,9 +154,8 @@ Module Main
             ElseIf t < 5 Then
                 s = s & Slowo(t) & "miliony "
             Else
-                ' From 5 millions up, a last digit of 2 to 4 outside 12 to 14 takes "miliony", e.g. 22;
-                ' others take "milionów", e.g. 25 or 112.
-                If (t - Int(t / 10) * 10) >= 2 And (t - Int(t / 10) * 10) <= 4 And Not ((t - Int(t / 100) * 100) >= 12 And (t - Int(t / 100) * 100) <= 14) Then
+                ' From 5 millions up, e.g. 22 takes "miliony"; others take "milionów", e.g. 25 or 112.
+                If FormaDwaDoCztery(t) Then
                     s = s & Slowo(t) & "miliony "
                 Else
                     s = s & Slowo(t) & "milionów "
@@ -172,7 +171,7 @@ Module Main
             ElseIf i < 5 Then
                 s = s & Slowo(i) & "tysiące "
             Else
-                If (i - Int(i / 10) * 10) >= 2 And (i - Int(i / 10) * 10) <= 4 And Not ((i - Int(i / 100) * 100) >= 12 And (i - Int(i / 100) * 100) <= 14) Then
+                If FormaDwaDoCztery(i) Then
                     s = s & Slowo(i) & "tysiące "
                 Else
                     s = s & Slowo(i) & "tysięcy "
@@ -190,6 +189,14 @@ Module Main
 
         Return s
 
+    End Function
+
+    ''' <summary>
+    ''' True where a count of 5 or more takes the plural of 2 to 4 ("miliony", "tysiące"): a last
+    ''' digit of 2 to 4 outside 12 to 14.
+    ''' </summary>
+    Private Function FormaDwaDoCztery(ByVal liczba As Decimal) As Boolean
+        Return (liczba - Int(liczba / 10) * 10) >= 2 And (liczba - Int(liczba / 10) * 10) <= 4 And Not ((liczba - Int(liczba / 100) * 100) >= 12 And (liczba - Int(liczba / 100) * 100) <= 14)
     End Function
 
     '----- slowo -----
