@@ -20,7 +20,8 @@
 -- ----------------------------------------------------------------------------
 
 -- Program users. fldPassword is String.GetHashCode() of ID & password & login
--- (see frmUserLogin); 0 means "no password set yet": any password is accepted.
+-- (see frmUserLogin); 0 means "no password set yet": the user cannot log in
+-- until one is set in the user administration screen.
 CREATE TABLE [dbo].[tabUser] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [fldLogin] nvarchar(32) NOT NULL,
@@ -306,8 +307,7 @@ GO
 -- fldPassword = "1adminadmin".GetHashCode() (ID & password & login) as the
 -- program computes it under Mono: 4153995. Under .NET Framework the same
 -- string hashes to -79548467 (64-bit) or -1167625354 (32-bit); set
--- fldPassword = 0 to let the admin in with any password and set a new one
--- in the user administration screen.
+-- fldPassword to the matching value when running there.
 INSERT INTO [dbo].[tabUser] ([fldLogin], [fldPassword], [fldImie], [fldNazwisko], [fldDataHasla])
 VALUES (N'admin', 4153995, N'Administrator', N'Systemu', '2024-01-01T00:00:00');
 GO

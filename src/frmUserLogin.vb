@@ -52,7 +52,7 @@ Public Class frmUserLogin
             strImie = valuesCust2.First.fldImie
             strNazwisko = valuesCust2.First.fldNazwisko
             strPass = idCust & strPass & txtLogin.Text
-            If passCust = strPass.GetHashCode Or passCust = 0 Then
+            If passCust = strPass.GetHashCode Then
                 intIDUser = idCust
                 strLogin = txtLogin.Text
                 booOK = True

@@ -41,6 +41,14 @@ Public Class FormTests
             ' Closing the password window without OK leaves the user without a password.
             Assert.Empty(Odpowiadaj(Sub() frm.btnHaslo.PerformClick(), Sub(okno) okno.Close()).Skip(1))
             Assert.Equal(0, New tabUserTableAdapter().GetData().FindByID(user.ID).fldPassword)
+            ' Without a password the new user cannot log in.
+            Using frmLogowanie As New frmUserLogin
+                frmLogowanie.Show()
+                frmLogowanie.txtLogin.Text = "nowak"
+                frmLogowanie.txtPassword.Text = "cokolwiek"
+                Assert.Equal({"Spróbuj jeszcze raz"}, Odpowiadaj(Sub() frmLogowanie.btnZaloguj.PerformClick()))
+                Assert.False(frmLogowanie.booOK)
+            End Using
             Dim tytuly = Odpowiadaj(Sub() frm.btnHaslo.PerformClick(),
                                     Sub(okno)
                                         If TypeOf okno Is frmUserPassword Then CType(okno, frmUserPassword).txtHaslo.Text = "tajne"
